@@ -1,0 +1,5 @@
+Partial Class DS_Auxiliar
+    Partial Class PAISESDataTable
+    End Class
+
+End Class
