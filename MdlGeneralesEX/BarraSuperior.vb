@@ -35,7 +35,7 @@ Public Class BarraSuperior
     End Sub
 
     Private Function agregaBoton(ByVal texto As String, ByVal accion As Action) As Button
-        Dim boton As New Button With {.Text = texto, .AutoSize = True, .Font = New Font("Arial", 7)}
+        Dim boton As New Button With {.Text = texto, .Width = 45, .Margin = Padding.Empty, .Font = New Font("Arial", 7)}
         AddHandler boton.Click, Sub(sender, e) accion()
         panelBotones.Controls.Add(boton)
         Return boton

@@ -370,8 +370,7 @@ Public Class documentoCapitaniaPermisoFondeo
                                             gobjEJBDocumento.usuario_Solicitante.apellido_Materno.ToString.ToUpper)
             reporteFondeo.SetParameterValue("empresasolicitante", PAR_ValidaUsuario.NEmpresa.ToUpper)
             reporteFondeo.SetParameterValue("ExpedienteFirma", MyBase.firmaReportes())
-            ' The fechafondeo parameter is filled from the ETF editor.
-            reporteFondeo.SetParameterValue("fechafondeo", txtETF.Value)
+            reporteFondeo.SetParameterValue("fechafondeo", txtFFondeo.Value)
             reporteFondeo.SetParameterValue("causaFondeo", txtCausaFondeo.Text)
             frmImpresion.CrystalReportViewer1.ReportSource = reporteFondeo
             frmImpresion.Show()

@@ -27,6 +27,12 @@ Public Class Entorno
         escucha.Start()
         Puerto = CType(escucha.LocalEndpoint, IPEndPoint).Port
         escucha.Stop()
+        ' The form reads its catalogs from the folder of the running exe, which here is the test host's.
+        Dim catalogos As String = IO.Path.Combine(Application.StartupPath, "catalogos")
+        IO.Directory.CreateDirectory(catalogos)
+        For Each archivo As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "catalogos"))
+            IO.File.Copy(archivo, IO.Path.Combine(catalogos, IO.Path.GetFileName(archivo)), True)
+        Next
         Servidor = New EdiEjb.ServidorEdi(Puerto, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml"))
         Servidor.Iniciar()
         Ejemplo.Inicio.IniciarSesion(nidempresa, empresa, nidusuario, usuario)
