@@ -66,7 +66,7 @@ Public Module mdlGenerales
     ''' Visits every control of the form, containers included, except the toolbar.
     ''' </summary>
     Private Sub recorreControles(ByVal contenedor As Control, ByVal accion As Action(Of Control))
-        For Each ctrl As Control In contenedor.Controls
+        For Each ctrl As Control In contenedor.Controls.Cast(Of Control).ToList()
             If TypeOf ctrl Is BarraSuperior Then Continue For
             accion(ctrl)
             recorreControles(ctrl, accion)
@@ -92,7 +92,7 @@ Public Module mdlGenerales
     End Sub
 
     Public Sub limpiarMensajeroDeError(ByVal forma As Control, ByVal errorProvider As ErrorProvider)
-        recorreControles(forma, Sub(ctrl) errorProvider.SetError(ctrl, ""))
+        recorreControles(forma, Sub(ctrl) If esControlDeCaptura(ctrl) Then errorProvider.SetError(ctrl, ""))
     End Sub
 
     ''' <summary>

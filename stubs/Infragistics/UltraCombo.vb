@@ -80,6 +80,8 @@ Namespace Global.Infragistics.Win.UltraWinGrid
             Get
                 Dim i As Integer = SelectedIndex
                 If _rows Is Nothing OrElse i < 0 OrElse i >= _rows.Count Then Return Nothing
+                ' A row removed from its table (the catalog is being re-read) is no selection.
+                If _rows(i).RowState = DataRowState.Detached Then Return Nothing
                 Return _rows(i)
             End Get
         End Property
