@@ -139,7 +139,7 @@ Partial Public Class ServidorEdi
         If w Is Nothing Then Throw New InvalidOperationException("Falta el permiso de fondeo")
         Dim p = Convertir(Of ClsCaptPermisoFondeo)(w)
         If Not String.IsNullOrEmpty(w.nidBuque) Then p.buque = New ClsBuques With {.nid = w.nidBuque, .nombre = w.nombreBuque}
-        Dim doc = Documentos.FirstOrDefault(Function(x) x.nid = w.nidDocumento AndAlso Not String.IsNullOrEmpty(w.nidDocumento))
+        Dim doc = Documento(w.nidDocumento)
         Dim previo = If(doc Is Nothing, Nothing, PermisoDe(doc))
         If previo IsNot Nothing Then p.viaje = previo.viaje : p.causafondeo = previo.causafondeo
         Return GuardaPermiso(p, String_2, ClsCifrado_4)
@@ -182,7 +182,7 @@ Partial Public Class ServidorEdi
     End Function
 
     Private Function Buscar(nid As String) As ClsDocumento
-        Dim d = Documentos.FirstOrDefault(Function(x) x.nid = nid AndAlso Not String.IsNullOrEmpty(nid))
+        Dim d = Documento(nid)
         If d Is Nothing Then Throw New InvalidOperationException("Documento inexistente")
         Return d
     End Function

@@ -10,8 +10,6 @@
 Public Class ServidorEdi
     Public Const NS As String = "http://ediejbcontrol/"
     Private Const SOAP As String = "http://schemas.xmlsoap.org/soap/envelope/"
-    Public Const RutaControl As String = "EdiEjbtest2000/WSEDIV2ControlEJB"
-    Public Const RutaCapitania As String = "EdiEjbtest2000/EdiSessionEjbCapitania"
 
     ''' <summary>The documents (notices and permits), as the control client types. Lock it while reading it
     ''' during requests: every request runs under SyncLock Documentos.</summary>
@@ -20,16 +18,6 @@ Public Class ServidorEdi
     Public ReadOnly Avisos As New List(Of AvisoEdi)
     Public ReadOnly Usuarios As New List(Of UsuarioEdi)
     Public ReadOnly Property Url As String
-    Public ReadOnly Property UrlControl As String
-        Get
-            Return Url & RutaControl
-        End Get
-    End Property
-    Public ReadOnly Property UrlCapitania As String
-        Get
-            Return Url & RutaCapitania
-        End Get
-    End Property
 
     Private listener As HttpListener
     Private hilo As Thread
