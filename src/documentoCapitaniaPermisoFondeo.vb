@@ -233,13 +233,13 @@ Public Class documentoCapitaniaPermisoFondeo
     End Sub
 
     ''' <summary>
-    ''' gobjEJBDocumento is replaced before the permission check, so a refused Nuevo still discards
-    ''' the document that was loaded.
+    ''' gobjEJBDocumento and the consignee are replaced only after the permission check, so a refused
+    ''' Nuevo keeps the document that was loaded.
     ''' </summary>
     Public Sub Nuevo()
-        gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
         Dim blnCreado As Boolean = True
         If mdlGenerales.validaPermisoDeCreacion(enumTipoDocumento.EDS_PermisoDeFondeo) Then
+            gobjEJBDocumento = New WSEDIV2ControlEJB.ClsDocumento
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa
             mdlGenerales.habilitaDeshabilitaControles(Me, True)
             gEstadoDocumentoActual = enumEstadoDeDocumento.Nuevo_Incompleto
@@ -255,13 +255,13 @@ Public Class documentoCapitaniaPermisoFondeo
             habilitarDeshabilitarCaptura()
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             blnCreado = True
+            txtconsignataria.Text = PAR_ValidaUsuario.NEmpresa
         Else
             MsgBox("El Documento no debe ser creado por miembros de API")
             blnCreado = False
         End If
         ' Runs whether or not creation was allowed. The catalogs are reloaded after
         ' limpiarControles has cleared the combos.
-        txtconsignataria.Text = PAR_ValidaUsuario.NEmpresa
         EnlazarControles()
     End Sub
 

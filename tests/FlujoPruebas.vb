@@ -12,7 +12,7 @@ Imports Pruebas.FormaPruebas
 ''' </summary>
 Public Class FlujoPruebas
 
-    Private Const PERMISO_APROBADO As Integer = 602
+    Public Const PERMISO_APROBADO As Integer = 602
     Private Const PERMISO_DE_OTRO As Integer = 603
 
     Private Shared Function Estado(ByVal entorno As Entorno, ByVal nid As Integer) As enumEstadoDeDocumento

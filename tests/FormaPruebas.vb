@@ -48,6 +48,16 @@ Public Class FormaPruebas
                 Assert.False(forma.Controls.Find("txtobjeto_Fondeo", True)(0).Enabled)
                 Assert.False(Barra(forma).tlbarBtnGrabar.Enabled)
             End Using
+            Dim guardado As WSEDIV2ControlEJB.ClsCaptPermisoFondeo = entorno.Servidor.Documento(CStr(FlujoPruebas.PERMISO_APROBADO)).captpermisofondeo(0)
+            Dim campos As String() = {guardado.consignataria, guardado.nombreBuque, guardado.bandera, guardado.causafondeo, guardado.objeto_Fondeo}
+            Using forma As documentoCapitaniaPermisoFondeo = Ejemplo.Inicio.AbrirDocumento(FlujoPruebas.PERMISO_APROBADO, enumAccionesDeDocumento.Nuevo)
+                forma.Show()
+                Barra(forma).tlbarBtnRechazar.PerformClick()
+                Dim rechazado As WSEDIV2ControlEJB.ClsDocumento = entorno.Servidor.Documento(CStr(FlujoPruebas.PERMISO_APROBADO))
+                Assert.Equal(CStr(CInt(enumEstadoDeDocumento.Rechazado)), rechazado.estado_documento)
+                Dim permiso As WSEDIV2ControlEJB.ClsCaptPermisoFondeo = rechazado.captpermisofondeo(0)
+                Assert.Equal(campos, {permiso.consignataria, permiso.nombreBuque, permiso.bandera, permiso.causafondeo, permiso.objeto_Fondeo})
+            End Using
         End Using
     End Sub
 

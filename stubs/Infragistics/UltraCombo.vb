@@ -16,6 +16,7 @@ Namespace Global.Infragistics.Win.UltraWinGrid
         Private _member, _displayMember, _valueMember As String
         Private _busy As Boolean
         Private _kept As Integer = -1
+        Private _keptValue As Object
 
         Public Sub New()
             MyBase.DropDownStyle = ComboBoxStyle.DropDownList
@@ -92,6 +93,7 @@ Namespace Global.Infragistics.Win.UltraWinGrid
             Try
                 MyBase.SelectedIndex = i
                 _kept = i
+                _keptValue = Value
             Finally
                 _busy = False
             End Try
@@ -99,7 +101,8 @@ Namespace Global.Infragistics.Win.UltraWinGrid
 
         ''' <summary>Re-reads the rows from DataSource/DataMember.</summary>
         Public Sub DataBind()
-            Dim keep As Object = Value
+            ' The selected row may already be gone from a table cleared for re-reading; its value is kept.
+            Dim keep As Object = _keptValue
             _busy = True
             Try
                 _rows = ReadRows(_source, _member)
@@ -148,6 +151,7 @@ Namespace Global.Infragistics.Win.UltraWinGrid
                     Return
                 End If
                 _kept = SelectedIndex
+                _keptValue = Value
             End If
             MyBase.OnSelectedIndexChanged(e)
         End Sub
