@@ -15,7 +15,7 @@ Public Class FlujoPruebas
     Public Const PERMISO_APROBADO As Integer = 602
     Private Const PERMISO_DE_OTRO As Integer = 603
 
-    Private Shared Function Estado(ByVal entorno As Entorno, ByVal nid As Integer) As enumEstadoDeDocumento
+    Public Shared Function Estado(ByVal entorno As Entorno, ByVal nid As Integer) As enumEstadoDeDocumento
         Return CType(CInt(entorno.Servidor.Documento(CStr(nid)).estado_documento), enumEstadoDeDocumento)
     End Function
 

@@ -53,9 +53,8 @@ Public Class FormaPruebas
             Using forma As documentoCapitaniaPermisoFondeo = Ejemplo.Inicio.AbrirDocumento(FlujoPruebas.PERMISO_APROBADO, enumAccionesDeDocumento.Nuevo)
                 forma.Show()
                 Barra(forma).tlbarBtnRechazar.PerformClick()
-                Dim rechazado As WSEDIV2ControlEJB.ClsDocumento = entorno.Servidor.Documento(CStr(FlujoPruebas.PERMISO_APROBADO))
-                Assert.Equal(CStr(CInt(enumEstadoDeDocumento.Rechazado)), rechazado.estado_documento)
-                Dim permiso As WSEDIV2ControlEJB.ClsCaptPermisoFondeo = rechazado.captpermisofondeo(0)
+                Assert.Equal(enumEstadoDeDocumento.Rechazado, FlujoPruebas.Estado(entorno, FlujoPruebas.PERMISO_APROBADO))
+                Dim permiso As WSEDIV2ControlEJB.ClsCaptPermisoFondeo = entorno.Servidor.Documento(CStr(FlujoPruebas.PERMISO_APROBADO)).captpermisofondeo(0)
                 Assert.Equal(campos, {permiso.consignataria, permiso.nombreBuque, permiso.bandera, permiso.causafondeo, permiso.objeto_Fondeo})
             End Using
         End Using
