@@ -28,7 +28,7 @@ Public Class Dialog1
     Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim filtro As New ClsDocumentoConsultaFiltro
         Dim docs As ClsDocumentoConsulta()
-        Dim rBUENOS As DataRow
+        Dim filaViaje As DataRow
         Dim x As Integer
         docs = Nothing
         filtro.tipoDocumento = 3
@@ -61,30 +61,30 @@ Public Class Dialog1
         ' One grid row per returned document; an empty field is stored as "" and is not passed to
         ' DesEncriptado.
         For x = 0 To docs.Length - 1
-            rBUENOS = DS_Auxiliar1.ViajesCorto.NewRow()
+            filaViaje = DS_Auxiliar1.ViajesCorto.NewRow()
             If docs(x).vid <> "" Then
-                rBUENOS.Item("Vid") = DesEncriptado(docs(x).vid, "")
+                filaViaje.Item("Vid") = DesEncriptado(docs(x).vid, "")
             Else
-                rBUENOS.Item("Vid") = ""
+                filaViaje.Item("Vid") = ""
             End If
             If docs(x).buque <> "" Then
-                rBUENOS.Item("Buque") = DesEncriptado(docs(x).nombre_Buque, "")
+                filaViaje.Item("Buque") = DesEncriptado(docs(x).nombre_Buque, "")
             Else
-                rBUENOS.Item("Buque") = ""
+                filaViaje.Item("Buque") = ""
             End If
             If docs(x).eta <> "" Then
-                rBUENOS.Item("Eta") = DesEncriptado(docs(x).eta, "")
+                filaViaje.Item("Eta") = DesEncriptado(docs(x).eta, "")
             Else
-                rBUENOS.Item("Eta") = ""
+                filaViaje.Item("Eta") = ""
             End If
             If docs(x).nid <> "" Then
-                rBUENOS.Item("niddocumento") = DesEncriptado(docs(x).nid, "")
+                filaViaje.Item("niddocumento") = DesEncriptado(docs(x).nid, "")
             Else
-                rBUENOS.Item("niddocumento") = ""
+                filaViaje.Item("niddocumento") = ""
             End If
 
 
-            DS_Auxiliar1.ViajesCorto.Rows.Add(rBUENOS)
+            DS_Auxiliar1.ViajesCorto.Rows.Add(filaViaje)
         Next x
         ' Rebinds so the grid shows the rows just added to ViajesCorto.
         Me.gridCatalogo.DataBind()
@@ -115,12 +115,12 @@ Public Class Dialog1
     End Sub
 
     Private Sub gridCatalogo_DoubleClickRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles gridCatalogo.DoubleClickRow
-        Dim aux As String
+        Dim nidDocumento As String
         If gridCatalogo.Rows.Count > 0 Then
             ' The hidden niddocumento column holds the decrypted document id, which is what the
             ' notice lookup needs.
-            aux = gridCatalogo.ActiveRow.Cells.Item("niddocumento").Value.ToString
-            aviso = WS_WSEDIV2ControlEJB.AvisoArriboConsulta(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario, aux)
+            nidDocumento = gridCatalogo.ActiveRow.Cells.Item("niddocumento").Value.ToString
+            aviso = WS_WSEDIV2ControlEJB.AvisoArriboConsulta(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario, nidDocumento)
 
             ' Closing here lets the ShowDialog overload return the notice just loaded.
             Me.Close()

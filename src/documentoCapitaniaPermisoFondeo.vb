@@ -508,7 +508,7 @@ Public Class documentoCapitaniaPermisoFondeo
     ''' Refreshes the parent's query so its list shows changes made here. This needs Option Strict
     ''' Off for the late-bound call.
     ''' </summary>
-    Private Sub documentoAduanaMultTraspaleo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub documentoCapitaniaPermisoFondeo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not objParent Is Nothing Then
             objParent.ejecutarConsulta()
         End If
@@ -518,7 +518,7 @@ Public Class documentoCapitaniaPermisoFondeo
     ''' <summary>
     ''' Load fires on first Show. If Init ran before Show, this overrides the type Init received.
     ''' </summary>
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub documentoCapitaniaPermisoFondeo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         gTipoDocumento = enumTipoDocumento.EDS_PermisoDeFondeo
     End Sub
 
@@ -574,7 +574,7 @@ Public Class documentoCapitaniaPermisoFondeo
     ''' <summary>
     ''' txtviaje is always disabled for typing, so this fires only when code sets the voyage.
     ''' </summary>
-    Private Sub txtVID_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtviaje.ValueChanged
+    Private Sub txtviaje_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtviaje.ValueChanged
         If txtviaje.Text = "" Then
             nombreBuque.ReadOnly = False
         Else
