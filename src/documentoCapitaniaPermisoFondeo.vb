@@ -276,7 +276,7 @@ Public Class documentoCapitaniaPermisoFondeo
         If validaDatos() Then
             If validaAutoAsignacion(False) Then
                 If actualizacionDeDocumento() Then
-                    If CBool(MyBase.firmarDocumentoDigitalmente()) Then
+                    If MyBase.firmarDocumentoDigitalmente() Then
                         If MyBase.ControlDeFlujos(PAR_ValidaUsuario.nidempresa, PAR_ValidaUsuario.nidusuario) Then
                             gobjEJBDocumento.nidestado_documento = CStr(enumEstadoDeDocumento.Aprobado)
                             txtEstado.Text = "Aprobado"
@@ -365,9 +365,9 @@ Public Class documentoCapitaniaPermisoFondeo
             reporteFondeo.SetParameterValue("codigodocumento", txtCodigo.Text)
             reporteFondeo.SetParameterValue("fechacreacion", dtpFechaDeCreacion.Text)
             reporteFondeo.SetParameterValue("nombrebuque", nombreBuque.Text.ToUpper)
-            reporteFondeo.SetParameterValue("usuariosolicitante", gobjEJBDocumento.usuario_Solicitante.nombre.ToString.ToUpper & " " & _
-                                            gobjEJBDocumento.usuario_Solicitante.apellido_Paterno.ToString.ToUpper & " " & _
-                                            gobjEJBDocumento.usuario_Solicitante.apellido_Materno.ToString.ToUpper)
+            reporteFondeo.SetParameterValue("usuariosolicitante", gobjEJBDocumento.usuario_Solicitante.nombre.ToUpper & " " & _
+                                            gobjEJBDocumento.usuario_Solicitante.apellido_Paterno.ToUpper & " " & _
+                                            gobjEJBDocumento.usuario_Solicitante.apellido_Materno.ToUpper)
             reporteFondeo.SetParameterValue("empresasolicitante", PAR_ValidaUsuario.NEmpresa.ToUpper)
             reporteFondeo.SetParameterValue("ExpedienteFirma", MyBase.firmaReportes())
             reporteFondeo.SetParameterValue("fechafondeo", txtFFondeo.Value)
@@ -654,10 +654,6 @@ Public Class documentoCapitaniaPermisoFondeo
     ''' </summary>
     Private Function CrearDocumento() As Boolean
         Dim resultado As Boolean = False
-        Dim NumErr_WS As Integer
-        Dim msjError As String = ""
-        Dim numDocs As Integer = 0
-        Dim numdoc As Integer = 0
 
 
         Try
@@ -708,24 +704,16 @@ Public Class documentoCapitaniaPermisoFondeo
                 gobjEJBDocumento.captpermisofondeo(0).buque = buque
 
                 Dim objCifradoDocumentos As New WSEDIV2ControlEJB.ClsCifrado
-                Dim ValorCifrar As String = ""
-
-                Dim usuaEmpre As New WSEDIV2ControlEJB.ClsValidaUsuario
-                usuaEmpre.nidusuario = PAR_ValidaUsuario.nidusuario
-                usuaEmpre.nidempresa = PAR_ValidaUsuario.nidempresa
-
-                ValorCifrar = gobjEJBDocumento.nid.ToString
-
 
                 ' The service receives the nid encrypted with the CifradoDocumento key.
                 ' obtenerDocumento uses the CifradoDocumentoPlaneacion key instead.
-                objCifradoDocumentos.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, ValorCifrar)
+                objCifradoDocumentos.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
 
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
                 ' The returned string is not inspected. Success means only that the call did not
                 ' throw.
-                Dim resultadoWS As String = WS_WSEDIV2ControlEJB.captPermisoFondeoDocumento(gobjEJBDocumento.captpermisofondeo(0), "I", PAR_ClsValidaUsuario, objCifradoDocumentos)
+                WS_WSEDIV2ControlEJB.captPermisoFondeoDocumento(gobjEJBDocumento.captpermisofondeo(0), "I", PAR_ClsValidaUsuario, objCifradoDocumentos)
                 resultado = True
             Else
                 gEstadoDocumentoActual = enumEstadoDeDocumento.sin_estado
@@ -744,7 +732,6 @@ Public Class documentoCapitaniaPermisoFondeo
     ''' </summary>
     Sub obtenerDocumento(ByVal nid As Integer) Implements MdlGeneralesEX.MFB.obtenerDocumento
 
-        Dim validaUsuario As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifradoDocumentos As New WSEDIV2ControlEJB.ClsCifrado
 
         Try
@@ -752,8 +739,6 @@ Public Class documentoCapitaniaPermisoFondeo
             EnlazarControles()
 
             objCifradoDocumentos.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumentoPlaneacion, CStr(nid))
-
-            Dim cifradoDocumento As New AduanaMultipleDocumento
 
             PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
             PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
@@ -807,8 +792,6 @@ Public Class documentoCapitaniaPermisoFondeo
     Private Function actualizacionDeDocumento() As Boolean Implements MdlGeneralesEX.MFB.actualizacionDeDocumento
 
         Dim Actualizado As Boolean = False
-        Dim msjError As String = ""
-        Dim NumErr_WS As String = ""
 
 
         Try
@@ -848,10 +831,8 @@ Public Class documentoCapitaniaPermisoFondeo
             gobjEJBDocumento.captpermisofondeo(0).buque = buque
 
             Dim usuaEmpre As New WSEDIV2ControlEJB.ClsValidaUsuario
-            Dim resultadoUpdtEnjb As String = ""
 
             Dim objCifradoDocumentos As New WSEDIV2ControlEJB.ClsCifrado
-            Dim ValorCifrar As String = ""
 
             Try
 
@@ -861,8 +842,7 @@ Public Class documentoCapitaniaPermisoFondeo
 
                 If Not usuaEmpre Is Nothing Then
                     Try
-                        ValorCifrar = gobjEJBDocumento.nid
-                        objCifradoDocumentos.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, ValorCifrar)
+                        objCifradoDocumentos.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
 
 
                         WS_WSEDIV2ControlEJB.captPermisoFondeoDocumento(gobjEJBDocumento.captpermisofondeo(0), "U", PAR_ClsValidaUsuario, objCifradoDocumentos)

@@ -1340,25 +1340,4 @@ Namespace WSEDIV2ControlEJB
         End Property
     End Class
     
-    '''<remarks/>
-    <System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://ediejbcontrol/")>  _
-    Public Class AduanaMultipleDocumento
-        
-        Private niddocumentoField As String
-
-        '''<remarks/>
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Property niddocumento() As String
-            Get
-                Return Me.niddocumentoField
-            End Get
-            Set
-                Me.niddocumentoField = value
-            End Set
-        End Property
-    End Class
-    
 End Namespace
